@@ -1,0 +1,13 @@
+''' <summary>
+''' Handles clauses bind these handlers, so renaming a method does not change which events fire it.
+''' </summary>
+Public Class Info_Erunt
+
+    Private Sub Info_Eruntt_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+    End Sub
+
+    Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.Click
+
+    End Sub
+End Class
