@@ -1,0 +1,13 @@
+''' <summary>
+''' Update reminder shown before a scan with ThreatFire. A checked box creates the
+''' DontAskAgain5 key, whose presence makes the menus skip this reminder.
+''' </summary>
+Public Class Reminder5
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If CheckBox1.Checked Then
+            Registry.CurrentUser.CreateSubKey("Software\DontAskAgain5")
+        End If
+        Me.Close()
+    End Sub
+End Class
