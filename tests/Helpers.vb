@@ -10,7 +10,6 @@ Module Helpers
 
     Sub New()
         Environment.SetEnvironmentVariable("STANDIN_LOG", StandinLog)
-        Environment.SetEnvironmentVariable("PATH", StubDir & ":" & Environment.GetEnvironmentVariable("PATH"))
     End Sub
 
     ''' <summary>Runs click; each modal window it opens is handed to answer (or closed), and its title returned.</summary>
