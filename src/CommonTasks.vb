@@ -18,6 +18,8 @@ Public Class CommonTasks
             ' ShowDialog blocks, so the scanner starts only after the reminder closes. The scanner
             ' starts whatever the dialog returns.
             Reminder1.ShowDialog()
+        Else
+            OpenOrMake.Close()
         End If
         Try
             ' The path is fixed under Program Files. Any exception from Process.Start, not just a
@@ -34,6 +36,8 @@ Public Class CommonTasks
 
         If OpenOrMake Is Nothing Then
             Reminder3.ShowDialog()
+        Else
+            OpenOrMake.Close()
         End If
         Try
             Process.Start("C:\Program Files\a-squared Free\a2free.exe")
@@ -48,6 +52,8 @@ Public Class CommonTasks
 
         If OpenOrMake Is Nothing Then
             Reminder2.ShowDialog()
+        Else
+            OpenOrMake.Close()
         End If
         Try
             Process.Start("C:\Program Files\Lavasoft\Ad-Aware\Ad-Aware.exe")

@@ -6,7 +6,7 @@ Public Class Reminder5
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If CheckBox1.Checked Then
-            Registry.CurrentUser.CreateSubKey("Software\DontAskAgain5")
+            Registry.CurrentUser.CreateSubKey("Software\DontAskAgain5").Close()
         End If
         Me.Close()
     End Sub

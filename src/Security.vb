@@ -23,6 +23,8 @@ Public Class Security
         If MyKey Is Nothing Then
             ' ShowDialog is modal, so ThreatFire starts only after the reminder has been closed.
             Reminder5.ShowDialog()
+        Else
+            MyKey.Close()
         End If
         Try
             System.Diagnostics.Process.Start("C:\Program Files\ThreatFire\TFGui.exe")
@@ -51,6 +53,8 @@ Public Class Security
         Dim MyKey As RegistryKey = registry.currentUser.openSubKey("Software\DontAskAgain4")
         If MyKey Is Nothing Then
             Reminder4.ShowDialog()
+        Else
+            MyKey.Close()
         End If
         Try
             System.Diagnostics.Process.Start("C:\Program Files\SpywareBlaster\spywareblaster.exe")
@@ -64,6 +68,8 @@ Public Class Security
         Dim MyKey As RegistryKey = registry.currentUser.openSubKey("Software\DontAskAgain2")
         If MyKey Is Nothing Then
             Reminder2.ShowDialog()
+        Else
+            MyKey.Close()
         End If
         Try
             System.Diagnostics.Process.Start("C:\Program Files\Lavasoft\Ad-Aware\Ad-Aware.exe")
@@ -77,6 +83,8 @@ Public Class Security
         Dim MyKey As RegistryKey = registry.currentUser.openSubKey("Software\DontAskAgain3")
         If MyKey Is Nothing Then
             Reminder3.ShowDialog()
+        Else
+            MyKey.Close()
         End If
         Try
             System.Diagnostics.Process.Start("C:\Program Files\a-squared Free\a2free.exe")
@@ -140,6 +148,8 @@ Public Class Security
         Dim MyKey As RegistryKey = registry.currentUser.openSubKey("Software\DontAskAgain1")
         If MyKey Is Nothing Then
             Reminder1.ShowDialog()
+        Else
+            MyKey.Close()
         End If
         Try
             System.Diagnostics.Process.Start("C:\Program Files\Malwarebytes' Anti-Malware\mbam.exe")
