@@ -12,10 +12,10 @@ Public Class Defrag
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Try
             ' Any launch failure, not only a missing file, lands in this catch and shows the
-            ' not-installed warning; 48 is the exclamation icon.
+            ' not-installed warning.
             System.Diagnostics.Process.Start("C:\Program Files\PageDefrag\pagedfrg.exe")
         Catch ex As Exception
-            MsgBox("Program is either not installed or is installed in the wrong location." & vbCrLf & "View the AZFL 'Info' page for program information and download.", 48, "AZFL cannot find PageDefrag")
+            MsgBox("Program is either not installed or is installed in the wrong location." & vbCrLf & "View the AZFL 'Info' page for program information and download.", MsgBoxStyle.Exclamation, "AZFL cannot find PageDefrag")
         End Try
     End Sub
 
@@ -26,7 +26,7 @@ Public Class Defrag
         Try
             System.Diagnostics.Process.Start("C:\Program Files\MyDefrag\MyDefragGUI.exe")
         Catch ex As Exception
-            MsgBox("Program is either not installed or is installed in the wrong location." & vbCrLf & "View the AZFL 'Info' page for program information and download.", 48, "AZFL cannot find MyDefrag")
+            MsgBox("Program is either not installed or is installed in the wrong location." & vbCrLf & "View the AZFL 'Info' page for program information and download.", MsgBoxStyle.Exclamation, "AZFL cannot find MyDefrag")
         End Try
     End Sub
 
@@ -34,7 +34,7 @@ Public Class Defrag
         Try
             System.Diagnostics.Process.Start("C:\Program Files\Defraggler\Defraggler.exe")
         Catch ex As Exception
-            MsgBox("Program is either not installed or is installed in the wrong location." & vbCrLf & "View the AZFL 'Info' page for program information and download.", 48, "AZFL cannot find Defraggler")
+            MsgBox("Program is either not installed or is installed in the wrong location." & vbCrLf & "View the AZFL 'Info' page for program information and download.", MsgBoxStyle.Exclamation, "AZFL cannot find Defraggler")
         End Try
     End Sub
 
