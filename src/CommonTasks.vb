@@ -80,10 +80,7 @@ Public Class CommonTasks
     End Sub
 
 
-    ''' <summary>
-    ''' Despite its name, this handler is wired to BackupReg.
-    ''' </summary>
-    Private Sub Button1_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackupReg.Click
+    Private Sub BackupReg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackupReg.Click
         Try
             Process.Start("C:\Program Files\ERUNT\ERUNT.EXE")
         Catch ex As Exception
@@ -91,9 +88,9 @@ Public Class CommonTasks
         End Try
     End Sub
     ''' <summary>
-    ''' Wired to CleanRegCC, which opens the same CCleaner executable as the System Cleanup button.
+    ''' Opens the same CCleaner executable as the System Cleanup button.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CleanRegCC.Click
+    Private Sub CleanRegCC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CleanRegCC.Click
         Try
             Process.Start("C:\Program Files\CCleaner\CCleaner.exe")
         Catch ex As Exception
@@ -101,9 +98,9 @@ Public Class CommonTasks
         End Try
     End Sub
     ''' <summary>
-    ''' Wired to CleanRegEu. Button19 opens the same executable, so keep the two paths in step.
+    ''' Button19 opens the same executable, so keep the two paths in step.
     ''' </summary>
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CleanRegEu.Click
+    Private Sub CleanRegEu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CleanRegEu.Click
         Try
             Process.Start("C:\Program Files\Eusing Free Registry Cleaner\Regcleaner.exe")
         Catch ex As Exception
@@ -111,9 +108,9 @@ Public Class CommonTasks
         End Try
     End Sub
     ''' <summary>
-    ''' Wired to OptimizeReg. It expects NTREGOPT in the same folder that BackupReg uses for ERUNT.
+    ''' It expects NTREGOPT in the same folder that BackupReg uses for ERUNT.
     ''' </summary>
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptimizeReg.Click
+    Private Sub OptimizeReg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptimizeReg.Click
         Try
             Process.Start("C:\Program Files\ERUNT\NTREGOPT.EXE")
         Catch ex As Exception
@@ -122,10 +119,9 @@ Public Class CommonTasks
     End Sub
 
     ''' <summary>
-    ''' Wired to Button9 on the Virus Scan page. The antivirus form is shown before this form
-    ''' closes.
+    ''' Button9 is on the Virus Scan page. The antivirus form is shown before this form closes.
     ''' </summary>
-    Private Sub Button9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         AntiVirus.Show()
         Me.Close()
     End Sub
