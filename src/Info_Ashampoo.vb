@@ -3,7 +3,7 @@
 ''' </summary>
 Public Class Info_Ashampoo
 
-    Private Sub InfoAshampoo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Info_Ashampoo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 

@@ -3,7 +3,7 @@
 ''' </summary>
 Public Class Info_Erunt
 
-    Private Sub Info_Eruntt_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Info_Erunt_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 
