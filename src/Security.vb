@@ -19,7 +19,7 @@ Public Class Security
     Private Sub ThreatFire_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThreatFire.Click
         ' Only whether this key exists matters; none of its values are read. Each button with a
         ' reminder checks its own numbered key, and here DontAskAgain5 goes with Reminder5.
-        Dim MyKey As RegistryKey = registry.currentUser.openSubKey("Software\DontAskAgain5")
+        Dim MyKey As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\DontAskAgain5")
         If MyKey Is Nothing Then
             ' ShowDialog is modal, so ThreatFire starts only after the reminder has been closed.
             Reminder5.ShowDialog()
@@ -50,7 +50,7 @@ Public Class Security
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' This works like ThreatFire. If DontAskAgain4 is present, Reminder4 is skipped, and
         ' otherwise the launch waits until the dialog closes.
-        Dim MyKey As RegistryKey = registry.currentUser.openSubKey("Software\DontAskAgain4")
+        Dim MyKey As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\DontAskAgain4")
         If MyKey Is Nothing Then
             Reminder4.ShowDialog()
         Else
@@ -65,7 +65,7 @@ Public Class Security
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         ' DontAskAgain2 goes with Reminder2, and the launch waits until the dialog closes.
-        Dim MyKey As RegistryKey = registry.currentUser.openSubKey("Software\DontAskAgain2")
+        Dim MyKey As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\DontAskAgain2")
         If MyKey Is Nothing Then
             Reminder2.ShowDialog()
         Else
@@ -80,7 +80,7 @@ Public Class Security
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' DontAskAgain3 goes with Reminder3, and the launch waits until the dialog closes.
-        Dim MyKey As RegistryKey = registry.currentUser.openSubKey("Software\DontAskAgain3")
+        Dim MyKey As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\DontAskAgain3")
         If MyKey Is Nothing Then
             Reminder3.ShowDialog()
         Else
@@ -145,7 +145,7 @@ Public Class Security
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         ' DontAskAgain1 goes with Reminder1, and the launch waits until the dialog closes.
-        Dim MyKey As RegistryKey = registry.currentUser.openSubKey("Software\DontAskAgain1")
+        Dim MyKey As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\DontAskAgain1")
         If MyKey Is Nothing Then
             Reminder1.ShowDialog()
         Else
