@@ -3,8 +3,7 @@ Public Class Locate_Belarc
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             'Launch Belarc Advisor
-            Dim ePath As String = "C:\Program Files\Belarc\Advisor\BelarcAdvisor.exe"
-            Process.Start(ePath)
+            Process.Start("C:\Program Files\Belarc\Advisor\BelarcAdvisor.exe")
             'Exit Locator upon successful launch of Belarc Advisor
             Me.Close()
         Catch ex As Exception

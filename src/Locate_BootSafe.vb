@@ -3,8 +3,7 @@ Public Class Locate_BootSafe
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             'Launch BootSafe
-            Dim ePath As String = "C:\Program Files\Various Applications\BootSafe.exe"
-            Process.Start(ePath)
+            Process.Start("C:\Program Files\Various Applications\BootSafe.exe")
             'Exit Locator upon successful launch of BootSafe
             Me.Close()
         Catch ex As Exception

@@ -3,8 +3,7 @@ Public Class Locate_CpuZ
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             'Launch CPU-Z
-            Dim ePath As String = "C:\Program Files\CPUID\CPU-Z\cpuz.exe"
-            Process.Start(ePath)
+            Process.Start("C:\Program Files\CPUID\CPU-Z\cpuz.exe")
             'Exit Locator upon successful launch of CPU-Z
             Me.Close()
         Catch ex As Exception

@@ -3,8 +3,7 @@ Public Class Locate_DialaFix
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             'Launch Dial-a-fix
-            Dim ePath As String = "C:\Program Files\Various Applications\Dial-a-fix.exe"
-            Process.Start(ePath)
+            Process.Start("C:\Program Files\Various Applications\Dial-a-fix.exe")
             'Exit Locator upon successful launch of Dial-a-fix
             Me.Close()
         Catch ex As Exception

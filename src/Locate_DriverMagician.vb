@@ -3,8 +3,7 @@ Public Class Locate_DriverMagician
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             'Launch Driver Magician
-            Dim ePath As String = "C:\Program Files\Driver Magician Lite\DriverMagicianLite.exe"
-            Process.Start(ePath)
+            Process.Start("C:\Program Files\Driver Magician Lite\DriverMagicianLite.exe")
             'Exit Locator upon successful launch of Driver Magician
             Me.Close()
         Catch ex As Exception

@@ -3,8 +3,7 @@ Public Class Locate_HDTune
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             'Launch HD Tune
-            Dim ePath As String = "C:\Program Files\HD Tune\HDTune.exe"
-            Process.Start(ePath)
+            Process.Start("C:\Program Files\HD Tune\HDTune.exe")
             'Exit Locator upon successful launch of HD Tune
             Me.Close()
         Catch ex As Exception

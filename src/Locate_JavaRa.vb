@@ -3,8 +3,7 @@ Public Class Locate_JavaRa
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             'Launch JavaRa
-            Dim ePath As String = "C:\Program Files\Various Applications\JavaRa.exe"
-            Process.Start(ePath)
+            Process.Start("C:\Program Files\Various Applications\JavaRa.exe")
             'Exit Locator upon successful launch of JavaRa
             Me.Close()
         Catch ex As Exception

@@ -3,8 +3,7 @@ Public Class Locate_MWSnap
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             'Launch MWSnap
-            Dim ePath As String = "C:\Program Files\MWSnap\MWSnap.exe"
-            Process.Start(ePath)
+            Process.Start("C:\Program Files\MWSnap\MWSnap.exe")
             'Exit Locator upon successful launch of MWSnap
             Me.Close()
         Catch ex As Exception

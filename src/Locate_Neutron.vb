@@ -3,8 +3,7 @@ Public Class Locate_Neutron
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             'Launch Neutron
-            Dim ePath As String = "C:\Program Files\Various Applications\Neutron.exe"
-            Process.Start(ePath)
+            Process.Start("C:\Program Files\Various Applications\Neutron.exe")
             'Exit Locator upon successful launch of Neutron
             Me.Close()
         Catch ex As Exception

@@ -3,10 +3,9 @@ Public Class Locate_PCWizard
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             'Launch PC Wizard
-            Dim ePath As String = "C:\Program Files\PC Wizard 2008\PC Wizard.exe"
             ' This path must match the folder shown in Label2, because a launch failure only shows
             ' the message below.
-            Process.Start(ePath)
+            Process.Start("C:\Program Files\PC Wizard 2008\PC Wizard.exe")
             'Exit Locator upon successful launch of PC Wizard
             Me.Close()
         Catch ex As Exception

@@ -3,10 +3,9 @@ Public Class Locate_PasswordSafe
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             'Launch Password Safe
-            Dim ePath As String = "C:\Program Files\Password Safe\pwsafe.exe"
             ' If the exe is missing, Process.Start throws, so Me.Close is skipped and the popup
             ' stays open with its download link.
-            Process.Start(ePath)
+            Process.Start("C:\Program Files\Password Safe\pwsafe.exe")
             'Exit Locator upon successful launch of password safe
             Me.Close()
         Catch ex As Exception

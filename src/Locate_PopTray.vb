@@ -3,9 +3,8 @@ Public Class Locate_PopTray
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             'Launch popTray
-            Dim ePath As String = "C:\Program Files\PopTray\PopTray.exe"
             ' On failure the form is not closed, so the user can still click the download link.
-            Process.Start(ePath)
+            Process.Start("C:\Program Files\PopTray\PopTray.exe")
             'Exit Locator upon successful launch of PopTray
             Me.Close()
         Catch ex As Exception

@@ -3,8 +3,7 @@ Public Class Locate_ProcMon
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             'Launch ProcMon
-            Dim ePath As String = "C:\Program Files\Various Applications\Procmon.exe"
-            Process.Start(ePath)
+            Process.Start("C:\Program Files\Various Applications\Procmon.exe")
             'Exit Locator upon successful launch of ProcMon
             Me.Close()
         Catch ex As Exception

@@ -3,8 +3,7 @@ Public Class Locate_Recuva
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             'Launch Recuva
-            Dim ePath As String = "C:\Program Files\Recuva\recuva.exe"
-            Process.Start(ePath)
+            Process.Start("C:\Program Files\Recuva\recuva.exe")
             'Exit Locator upon successful launch of Recuva
             Me.Close()
         Catch ex As Exception

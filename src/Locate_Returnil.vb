@@ -3,8 +3,7 @@ Public Class Locate_Returnil
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             'Launch Returnil
-            Dim ePath As String = "C:\Program Files\Returnil\Returnil.exe"
-            Process.Start(ePath)
+            Process.Start("C:\Program Files\Returnil\Returnil.exe")
             'Exit Locator upon successful launch of Returnil
             Me.Close()
         Catch ex As Exception

@@ -3,8 +3,7 @@ Public Class Locate_SIW
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             'Launch SIW
-            Dim ePath As String = "C:\Program Files\Various Applications\siw.exe"
-            Process.Start(ePath)
+            Process.Start("C:\Program Files\Various Applications\siw.exe")
             'Exit Locator upon successful launch of SIW
             Me.Close()
         Catch ex As Exception

@@ -3,8 +3,7 @@ Public Class Locate_StartUpLite
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             'Launch StartUpLite
-            Dim ePath As String = "C:\Program Files\Various Applications\StartUpLite.exe"
-            Process.Start(ePath)
+            Process.Start("C:\Program Files\Various Applications\StartUpLite.exe")
             'Exit Locator upon successful launch of StartUpLite
             Me.Close()
         Catch ex As Exception

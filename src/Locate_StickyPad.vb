@@ -3,8 +3,7 @@ Public Class Locate_StickyPad
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             'Launch StickyPad
-            Dim ePath As String = "C:\Program Files\StickyPad\StickyPad.exe"
-            Process.Start(ePath)
+            Process.Start("C:\Program Files\StickyPad\StickyPad.exe")
             'Exit Locator upon successful launch of StickyPad
             Me.Close()
         Catch ex As Exception

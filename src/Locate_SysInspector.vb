@@ -3,8 +3,7 @@ Public Class Locate_SysInspector
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             'Launch SysInspector
-            Dim ePath As String = "C:\Program Files\Various Applications\SysInspector.exe"
-            Process.Start(ePath)
+            Process.Start("C:\Program Files\Various Applications\SysInspector.exe")
             'Exit Locator upon successful launch of SysInspector
             Me.Close()
         Catch ex As Exception

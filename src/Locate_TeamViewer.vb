@@ -3,8 +3,7 @@ Public Class Locate_TeamViewer
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             'Launch TeamViewer
-            Dim ePath As String = "C:\Program Files\TeamViewer\Version4\TeamViewer.exe"
-            Process.Start(ePath)
+            Process.Start("C:\Program Files\TeamViewer\Version4\TeamViewer.exe")
             'Exit Locator upon successful launch of TeamViewer
             Me.Close()
         Catch ex As Exception

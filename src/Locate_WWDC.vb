@@ -3,8 +3,7 @@ Public Class Locate_WWDC
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             'Launch WWDC
-            Dim ePath As String = "C:\Program Files\Various Applications\wwdc.exe"
-            Process.Start(ePath)
+            Process.Start("C:\Program Files\Various Applications\wwdc.exe")
             'Exit Locator upon successful launch of WWDC
             Me.Close()
         Catch ex As Exception
